@@ -1,0 +1,94 @@
+Imports WindowsApplication1
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each job of the main window, run through the real Form1 as the program starts it.
+''' </summary>
+Public Class Form1Tests
+
+    ' Runs action while a timer waits for a new form of type T to open, then closes it; returns that form.
+    Private Shared Function WhileOpen(Of T As Form)(ByVal action As Action) As T
+        Dim found As T = Nothing
+        Dim before = Application.OpenForms.Cast(Of Form).ToList()
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If TypeOf f Is T AndAlso Not before.Contains(f) Then
+                                           found = f
+                                           timer.Stop()
+                                           f.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return found
+    End Function
+
+    Private Shared Function ShownForm1() As Form1
+        Dim form As New Form1
+        form.Show()
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub StartOpensForm1AndEndsWhenItCloses()
+        Dim main = WhileOpen(Of Form1)(Sub() WindowsApplication1.My.MyApplication.Main(New String() {}))
+        Assert.NotNull(main)
+    End Sub
+
+    <Fact>
+    Public Sub SetFiltersWritesEveryPackAnew()
+        Dim gameDir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Lionhead Studios Ltd\TheMovies", "GameDir", gameDir)
+        Dim ini = Path.Combine(gameDir, "Data", "Postproc", "filters.ini")
+        Dim form = ShownForm1()
+
+        form.CheckBox1.Checked = True
+        form.CheckBox8.Checked = True
+        form.NumericUpDown2.Value = 0.3D
+        form.NumericUpDown7.Value = 0.75D
+        form.Button1.PerformClick()
+        Dim lines = File.ReadAllLines(ini)
+        For pack = 1 To 10
+            Assert.Equal("Blur = 1", lines(Array.IndexOf(lines, "[pack_" & pack & "]") + 1))
+        Next
+        Assert.Equal(10, lines.Count(Function(l) l = "HandColour = 1"))
+        Assert.Equal(10, lines.Count(Function(l) l = "Grain = 0.3"))
+        Assert.Equal(10, lines.Count(Function(l) l = "Contrast = 0.75"))
+
+        form.CheckBox1.Checked = False
+        form.NumericUpDown2.Value = 0.7D
+        form.Button1.PerformClick()
+        lines = File.ReadAllLines(ini)
+        Assert.Equal(10, lines.Count(Function(l) l.StartsWith("[pack_")))
+        Assert.Equal(10, lines.Count(Function(l) l = "Blur = 0"))
+        Assert.Equal(10, lines.Count(Function(l) l = "Grain = 0.7"))
+        Assert.DoesNotContain("Grain = 0.3", lines)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheWindow()
+        Dim form = ShownForm1()
+        form.ExitToolStripMenuItem.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub HelpOpensForm2AsADialog()
+        Dim form = ShownForm1()
+        Assert.NotNull(WhileOpen(Of Form2)(Sub() form.AboutToolStripMenuItem.PerformClick()))
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AboutOpensAboutBox1AsADialog()
+        Dim form = ShownForm1()
+        Assert.NotNull(WhileOpen(Of AboutBox1)(Sub() form.AboutToolStripMenuItem1.PerformClick()))
+        form.Close()
+    End Sub
+End Class
