@@ -307,8 +307,8 @@ Public Class Form1
         Dim filtersPath As String = ""
         Dim filter As String = ""
         Dim filtersIni As String = "filters.ini"
-        ' Windows paths ignore case, so "data\postproc" is the same folder that Button1 writes to.
-        filtersPath = My.Computer.FileSystem.CombinePath(GameDir, "data\postproc")
+        ' The same folder that Button1 writes to.
+        filtersPath = My.Computer.FileSystem.CombinePath(GameDir, "Data\Postproc")
         filter = My.Computer.FileSystem.CombinePath(filtersPath, filtersIni)
 
         ' A missing file is left alone, so a second click does nothing.

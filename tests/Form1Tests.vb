@@ -28,6 +28,13 @@ Public Class Form1Tests
         Return found
     End Function
 
+    ' Points the game stand-in's GameDir at a new temporary folder and returns filters.ini's path in it.
+    Private Shared Function NewFiltersIni() As String
+        Dim gameDir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Lionhead Studios Ltd\TheMovies", "GameDir", gameDir)
+        Return Path.Combine(gameDir, "Data", "Postproc", "filters.ini")
+    End Function
+
     Private Shared Function ShownForm1() As Form1
         Dim form As New Form1
         form.Show()
@@ -42,9 +49,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SetFiltersWritesEveryPackAnew()
-        Dim gameDir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Lionhead Studios Ltd\TheMovies", "GameDir", gameDir)
-        Dim ini = Path.Combine(gameDir, "Data", "Postproc", "filters.ini")
+        Dim ini = NewFiltersIni()
         Dim form = ShownForm1()
 
         form.CheckBox1.Checked = True
@@ -68,6 +73,18 @@ Public Class Form1Tests
         Assert.Equal(10, lines.Count(Function(l) l = "Blur = 0"))
         Assert.Equal(10, lines.Count(Function(l) l = "Grain = 0.7"))
         Assert.DoesNotContain("Grain = 0.3", lines)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RestoreDefaultDeletesFiltersIniOnce()
+        Dim ini = NewFiltersIni()
+        Dim form = ShownForm1()
+        form.Button1.PerformClick()
+        Assert.True(File.Exists(ini))
+        form.Button2.PerformClick()
+        Assert.False(File.Exists(ini))
+        form.Button2.PerformClick()
         form.Close()
     End Sub
 
