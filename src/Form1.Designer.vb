@@ -338,7 +338,6 @@ Partial Class Form1
         'LinkLabel1
         '
         Me.LinkLabel1.AutoSize = True
-        Me.LinkLabel1.LinkArea = New System.Windows.Forms.LinkArea(0, 0)
         Me.LinkLabel1.LinkVisited = True
         Me.LinkLabel1.Location = New System.Drawing.Point(12, 370)
         Me.LinkLabel1.Name = "LinkLabel1"

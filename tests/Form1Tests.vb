@@ -89,6 +89,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ClickOnTheLinkTextRunsTheLinkHandler()
+        Dim form = ShownForm1()
+        Dim link = form.LinkLabel1
+        link.LinkVisited = False
+        Dim click = New MouseEventArgs(MouseButtons.Left, 1, 5, link.Height \ 2, 0)
+        ' A real click, as the mouse gives it; the handler's message box, if the browser fails, is closed.
+        WhileOpen(Of Form)(Sub()
+                               For Each name In {"OnMouseDown", "OnMouseUp"}
+                                   GetType(LinkLabel).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {click})
+                               Next
+                           End Sub)
+        Assert.True(link.LinkVisited)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub ExitClosesTheWindow()
         Dim form = ShownForm1()
         form.ExitToolStripMenuItem.PerformClick()
