@@ -7,7 +7,7 @@ Imports System.IO
 Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        LabelVersion.Text = "Version " & My.Application.Info.Version.ToString
     End Sub
 
     ''' <summary>

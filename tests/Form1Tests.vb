@@ -105,6 +105,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub VersionLabelShowsTheProgramsVersion()
+        Dim form = ShownForm1()
+        Assert.Equal("Version " & GetType(Form1).Assembly.GetName().Version.ToString, form.LabelVersion.Text)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub ExitClosesTheWindow()
         Dim form = ShownForm1()
         form.ExitToolStripMenuItem.PerformClick()
