@@ -1,5 +1,3 @@
-Imports WindowsApplication1
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
