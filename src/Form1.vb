@@ -58,8 +58,12 @@ Public Class Form1
 
         Dim filtersPath As String = ""
         Dim filtersIni As String = "filters.ini"
-        ' When the GameDir registry value is missing, GetValue returns Nothing and CombinePath
-        ' throws before any folder or file is touched. This handler catches nothing.
+        ' When the GameDir registry value is missing, GetValue returns Nothing: say so and touch
+        ' no folder or file.
+        If GameDir Is Nothing Then
+            MessageBox.Show("Unable to find the game's folder.")
+            Exit Sub
+        End If
         filtersPath = My.Computer.FileSystem.CombinePath(GameDir, "Data\Postproc")
 
         ' Create the full file path
@@ -86,17 +90,17 @@ Public Class Form1
         Dim VSync() As String = {"VSync =", CheckBox6.CheckState}
         Dim AntiqueWhite() As String = {"Antiquewhite =", CheckBox7.CheckState}
         Dim HandColour() As String = {"HandColour =", CheckBox8.CheckState}
-        ' Each Decimal keeps its scale and is written with the current culture's decimal
-        ' separator. Every box runs from 0 to 1 in steps of 0.01 or 0.1. For example, Contrast
-        ' starts at 0.5 and one step up gives 0.51.
-        Dim EdgeFade() As String = {"EdgeFade =", NumericUpDown1.Value}
-        Dim Grain() As String = {"Grain =", NumericUpDown2.Value}
-        Dim Scratch() As String = {"Scratch =", NumericUpDown3.Value}
-        Dim Hair() As String = {"Hair =", NumericUpDown4.Value}
-        Dim CigaretteHoles() As String = {"CigaretteHoles =", NumericUpDown5.Value}
-        Dim Blotch() As String = {"Blotch =", NumericUpDown6.Value}
-        Dim Contrast() As String = {"Contrast =", NumericUpDown7.Value}
-        Dim Brightness() As String = {"Brightness =", NumericUpDown8.Value}
+        ' Each Decimal keeps its scale and is written with a dot as its decimal separator,
+        ' whatever the culture. Every box runs from 0 to 1 in steps of 0.01 or 0.1. For
+        ' example, Contrast starts at 0.5 and one step up gives 0.51.
+        Dim EdgeFade() As String = {"EdgeFade =", NumericUpDown1.Value.ToString(Globalization.CultureInfo.InvariantCulture)}
+        Dim Grain() As String = {"Grain =", NumericUpDown2.Value.ToString(Globalization.CultureInfo.InvariantCulture)}
+        Dim Scratch() As String = {"Scratch =", NumericUpDown3.Value.ToString(Globalization.CultureInfo.InvariantCulture)}
+        Dim Hair() As String = {"Hair =", NumericUpDown4.Value.ToString(Globalization.CultureInfo.InvariantCulture)}
+        Dim CigaretteHoles() As String = {"CigaretteHoles =", NumericUpDown5.Value.ToString(Globalization.CultureInfo.InvariantCulture)}
+        Dim Blotch() As String = {"Blotch =", NumericUpDown6.Value.ToString(Globalization.CultureInfo.InvariantCulture)}
+        Dim Contrast() As String = {"Contrast =", NumericUpDown7.Value.ToString(Globalization.CultureInfo.InvariantCulture)}
+        Dim Brightness() As String = {"Brightness =", NumericUpDown8.Value.ToString(Globalization.CultureInfo.InvariantCulture)}
 
 
         ' Write the ini file in the appropriate locations....
@@ -300,9 +304,13 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' This is the same registry lookup as in Button1, and it throws the same way when GameDir
+        ' This is the same registry lookup as in Button1, and it stops the same way when GameDir
         ' is absent.
         Dim GameDir As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Lionhead Studios Ltd\TheMovies", "GameDir", Nothing)
+        If GameDir Is Nothing Then
+            MessageBox.Show("Unable to find the game's folder.")
+            Exit Sub
+        End If
 
         Dim filtersPath As String = ""
         Dim filter As String = ""

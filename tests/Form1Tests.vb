@@ -49,6 +49,9 @@ Public Class Form1Tests
     Public Sub SetFiltersWritesEveryPackAnew()
         Dim ini = NewFiltersIni()
         Dim form = ShownForm1()
+        ' A culture with a decimal comma still writes a dot.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
 
         form.CheckBox1.Checked = True
         form.CheckBox8.Checked = True
@@ -71,6 +74,7 @@ Public Class Form1Tests
         Assert.Equal(10, lines.Count(Function(l) l = "Blur = 0"))
         Assert.Equal(10, lines.Count(Function(l) l = "Grain = 0.7"))
         Assert.DoesNotContain("Grain = 0.3", lines)
+        Threading.Thread.CurrentThread.CurrentCulture = culture
         form.Close()
     End Sub
 
