@@ -39,7 +39,7 @@ Public Class Form1
 
     ''' <summary>
     ''' This handler belongs to the menu item captioned "About" and opens AboutBox1. The item
-    ''' captioned "Help" is AboutToolStripMenuItem, handled further down.
+    ''' captioned "Help" is HelpToolStripMenuItem1, handled further down.
     ''' </summary>
     Private Sub AboutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
         ' Show AboutBox1 as a modal dialog box.
@@ -328,12 +328,12 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This handler belongs to the menu item captioned "Help", despite its name, and opens Form2.
+    ''' This handler belongs to the menu item captioned "Help" and opens Form2.
     ''' </summary>
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
 
         ' Show Form2 as a modal dialog box.
-        Dim AboutBox As New Form2
-        AboutBox.ShowDialog()
+        Dim HelpBox As New Form2
+        HelpBox.ShowDialog()
     End Sub
 End Class

@@ -123,7 +123,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub HelpOpensForm2AsADialog()
         Dim form = ShownForm1()
-        Assert.NotNull(WhileOpen(Of Form2)(Sub() form.AboutToolStripMenuItem.PerformClick()))
+        Assert.NotNull(WhileOpen(Of Form2)(Sub() form.HelpToolStripMenuItem1.PerformClick()))
         form.Close()
     End Sub
 
