@@ -67,8 +67,7 @@ Public Class Form1
         filtersPath = My.Computer.FileSystem.CombinePath(GameDir, "Data\Postproc")
 
         ' Create the full file path
-        Dim filepath As String = ""
-        filepath = My.Computer.FileSystem.CombinePath(filtersPath, filtersIni)
+        Dim filepath As String = My.Computer.FileSystem.CombinePath(filtersPath, filtersIni)
 
         ' Actually create the dir.  If it's already there, it doesn't do anything
         ' but doesn't throw an exception either.
@@ -313,17 +312,17 @@ Public Class Form1
         End If
 
         Dim filtersPath As String = ""
-        Dim filter As String = ""
+        Dim filepath As String = ""
         Dim filtersIni As String = "filters.ini"
         ' The same folder that Button1 writes to.
         filtersPath = My.Computer.FileSystem.CombinePath(GameDir, "Data\Postproc")
-        filter = My.Computer.FileSystem.CombinePath(filtersPath, filtersIni)
+        filepath = My.Computer.FileSystem.CombinePath(filtersPath, filtersIni)
 
         ' A missing file is left alone, so a second click does nothing.
-        If My.Computer.FileSystem.FileExists(filter) Then
+        If My.Computer.FileSystem.FileExists(filepath) Then
             ' The one-argument DeleteFile removes the file permanently; it does not go to the
             ' Recycle Bin.
-            My.Computer.FileSystem.DeleteFile(filter)
+            My.Computer.FileSystem.DeleteFile(filepath)
         End If
     End Sub
 
